@@ -133,4 +133,8 @@ Module Module1
     Public Fm119 As New Form119
     Public Fm120 As New Form120
     Public Fm121 As New Form121
+
+    Sub Main()
+        Application.Run(Fm99)
+    End Sub
 End Module

@@ -1,0 +1,3 @@
+Public Class Form110
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Form116
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Form35
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Form61
+    Inherits System.Windows.Forms.Form
+End Class

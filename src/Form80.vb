@@ -1,0 +1,3 @@
+Public Class Form80
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Form84
+    Inherits System.Windows.Forms.Form
+End Class

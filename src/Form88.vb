@@ -1,0 +1,3 @@
+Public Class Form88
+    Inherits System.Windows.Forms.Form
+End Class

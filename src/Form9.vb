@@ -1,0 +1,3 @@
+Public Class Form9
+    Inherits System.Windows.Forms.Form
+End Class

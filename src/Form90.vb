@@ -1,0 +1,3 @@
+Public Class Form90
+    Inherits System.Windows.Forms.Form
+End Class
