@@ -17,7 +17,6 @@ Partial Class Form99
     '注意: 以下為 Windows Form 設計工具所需的程序
     '請勿使用程式碼編輯器修改這些程序。
     '這可使用 Windows Form 設計工具予以修改。
-    '請不要使用程式碼編輯器進行修改。
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
